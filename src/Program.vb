@@ -1,0 +1,7 @@
+Module Program
+
+    Sub Main()
+        Application.Run(New SplashScreen1())
+    End Sub
+
+End Module
